@@ -127,9 +127,13 @@ Module Program
         End Using
     End Function
 
+    Private Function Badging() As String
+        Return Tool("aapt", "dump badging """ & Path.Combine(Forms.html2apk.TextBox3.Text, "Your_Web_App.apk") & """")
+    End Function
+
     ''' <summary>Every launcher icon that the APK's badging names holds the given PNG.</summary>
     Private Sub CheckIcons(apk As ZipArchive, png As Byte())
-        Dim icons = Tool("aapt", "dump badging """ & Path.Combine(Forms.html2apk.TextBox3.Text, "Your_Web_App.apk") & """").Split(ControlChars.Lf).
+        Dim icons = Badging().Split(ControlChars.Lf).
             Where(Function(l) l.StartsWith("application-icon-")).Select(Function(l) l.Split("'"c)(1)).ToList()
         Check(icons.Count = 4, "expected four densities: " & String.Join(", ", icons))
         For Each icon In icons
@@ -155,7 +159,7 @@ Module Program
         main.RadioButton1.Checked = True
         main.PictureBox2.ImageLocation = icon
         Using apk = Build("local")
-            Check(Tool("aapt", "dump badging """ & Path.Combine(main.TextBox3.Text, "Your_Web_App.apk") & """").Contains("application-label:'My Site'"), "not labelled My Site")
+            Check(Badging().Contains("application-label:'My Site'"), "not labelled My Site")
             Check(Text(apk, "assets/index.html") = "<p>own index</p>" AndAlso Text(apk, "assets/about.html") = "<p>about</p>", "the site's files are not in assets")
             Check(apk.GetEntry("assets/dafaultpage.html") IsNot Nothing, "no dafaultpage.html")
             CheckIcons(apk, File.ReadAllBytes(icon))
