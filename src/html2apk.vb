@@ -38,8 +38,7 @@ Public Class html2apk
             My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "apkd.cmd"), My.Resources.apkd, False)
             My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "move.cmd"), My.Resources.move, False)
             ' Shell returns without waiting, so apkd.cmd keeps running while the form is in use;
-            ' start_Tick later reads data/AndroidManifest.xml from the temp folder and throws if
-            ' it is not there yet.
+            ' start_Tick waits for it to finish before it touches data/ or data.apk.
             Shell(IO.Path.Combine(IO.Path.GetTempPath, "apkd.cmd"), AppWinStyle.Hide)
 
         Catch ex As Exception
@@ -214,22 +213,30 @@ Public Class html2apk
 
     End Sub
 
+    Private manifest As String
+
     Private Sub start_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles start.Tick
         convert.Show()
-        ' Needs data/AndroidManifest.xml in the temp folder, since ReadAllText throws if it is
-        ' missing. Every occurrence of YourAppName is replaced with the title, which TextBox2
-        ' limits to 25 characters.
-        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "data/AndroidManifest.xml"), My.Computer.FileSystem.ReadAllText(IO.Path.Combine(IO.Path.GetTempPath, "data/AndroidManifest.xml")).Replace("YourAppName", TextBox2.Text), False)    'Write Rename Application Name
-        ' data_Tick waits for data.apk to appear again, so the old copy is removed first; a
-        ' leftover would pass that check at once.
+        ' apktool writes apktool.yml last, so until it is there the decode started in Form1_Load
+        ' still reads data.apk and writes data/; start ticks again 100 ms later.
+        If Not File.Exists(IO.Path.Combine(IO.Path.GetTempPath, "data/apktool.yml")) Then Return
+        ' The manifest as decoded is kept, so that each build replaces YourAppName with its own
+        ' title, which TextBox2 limits to 25 characters and which is escaped for the XML.
+        If manifest Is Nothing Then manifest = My.Computer.FileSystem.ReadAllText(IO.Path.Combine(IO.Path.GetTempPath, "data/AndroidManifest.xml"))
+        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "data/AndroidManifest.xml"), manifest.Replace("YourAppName", Security.SecurityElement.Escape(TextBox2.Text)), False)    'Write Rename Application Name
+        ' data_Tick waits for data.apk to appear again and Timer1 for Learn_C.signed.apk, so old
+        ' copies are removed first; a leftover would pass those checks at once.
         File.Delete(IO.Path.Combine(IO.Path.GetTempPath, "data.apk"))
+        File.Delete(IO.Path.Combine(IO.Path.GetTempPath, "Learn_C.signed.apk"))
 
         My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "apkb.cmd"), My.Resources.apkb, False)       'Write Resource in Windows Temp
-        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "compile.cmd"), My.Resources.compile, True) 'Write Resource in Windows Temp
-        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "sign.cmd"), My.Resources.Sign, True)       'Write Resource in Windows Temp
-        My.Computer.FileSystem.WriteAllBytes(IO.Path.Combine(IO.Path.GetTempPath, "signapk.jar"), My.Resources.signapk, True)      'Write Resource in Windows Temp
-        My.Computer.FileSystem.WriteAllBytes(IO.Path.Combine(IO.Path.GetTempPath, "testkey.pk8"), My.Resources.testkey, True)      'Write Resource in Windows Temp
-        My.Computer.FileSystem.WriteAllBytes(IO.Path.Combine(IO.Path.GetTempPath, "testkey.x509.pem"), My.Resources.testkey_x509, True)     'Write Resource in Windows Temp
+        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "compile.cmd"), My.Resources.compile, False) 'Write Resource in Windows Temp
+        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "sign.cmd"), My.Resources.Sign, False)       'Write Resource in Windows Temp
+        My.Computer.FileSystem.WriteAllBytes(IO.Path.Combine(IO.Path.GetTempPath, "signapk.jar"), My.Resources.signapk, False)      'Write Resource in Windows Temp
+        My.Computer.FileSystem.WriteAllBytes(IO.Path.Combine(IO.Path.GetTempPath, "testkey.pk8"), My.Resources.testkey, False)      'Write Resource in Windows Temp
+        My.Computer.FileSystem.WriteAllBytes(IO.Path.Combine(IO.Path.GetTempPath, "testkey.x509.pem"), My.Resources.testkey_x509, False)     'Write Resource in Windows Temp
+        ' timercopy_Tick deletes 7za.exe after each build, and compile.cmd needs it.
+        My.Computer.FileSystem.WriteAllBytes(IO.Path.Combine(IO.Path.GetTempPath, "7za.exe"), My.Resources._7za, False)
 
         ' Shell does not wait, so apkb.cmd runs alongside the folder and icon steps below.
         Shell(IO.Path.Combine(IO.Path.GetTempPath, "apkb.cmd"), AppWinStyle.Hide)
@@ -264,11 +271,11 @@ Public Class html2apk
             My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/dafaultpage.html"), My.Resources.defaultpage, True)    'Write Resource in Windows Temp
 
             ' With Index.html chosen nothing is written here, so the site's own index.html is the
-            ' start page.
+            ' start page; otherwise the redirect page takes the place of the site's index.html.
             If RadioButton2.Checked Then
-                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html"), My.Resources.indexphp, True) 'Write Resource in Windows Temp
+                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html"), My.Resources.indexphp, False) 'Write Resource in Windows Temp
             ElseIf RadioButton3.Checked Then
-                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html"), My.Resources.indexhtm, True)    'Write Resource in Windows Temp
+                My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html"), My.Resources.indexhtm, False)    'Write Resource in Windows Temp
             End If
 
         ElseIf http.Checked Then
@@ -278,9 +285,8 @@ Public Class html2apk
         Else
             My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html"), My.Resources.index, True)    'Write Resource in Windows Temp
             My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html"), My.Computer.FileSystem.ReadAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html")).Replace("userlink", TextBox1.Text), False)  'Write User URL to Index.html in Windows Temp
-            ' Replace is case-sensitive and changes every occurrence of "http" in the page, not
-            ' only the one in the URL.
-            My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html"), My.Computer.FileSystem.ReadAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html")).Replace("http", "https"), False) 'Load Index.html & Change From HTTP TO HTTPS
+            ' Only the scheme before the URL changes; a URL typed with https:// keeps its own.
+            My.Computer.FileSystem.WriteAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html"), My.Computer.FileSystem.ReadAllText(IO.Path.Combine(IO.Path.GetTempPath, "assets/index.html")).Replace("http://" & TextBox1.Text, If(TextBox1.Text.StartsWith("https://"), "", "https://") & TextBox1.Text), False) 'Load Index.html & Change From HTTP TO HTTPS
         End If
 
         data.Enabled = True

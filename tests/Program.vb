@@ -108,6 +108,7 @@ Module Program
     ''' <summary>Clicks "Generate APK !", answers OK and waits for Finish!, which it clicks; returns the APK.</summary>
     Private Function Build(output As String) As ZipArchive
         Dim main = Forms.html2apk
+        messages.Clear()
         main.TextBox3.Text = Directory.CreateDirectory(Path.Combine(work, output)).FullName
         main.Button4.PerformClick()
         Check(Not main.Button4.Enabled, "the build did not start")
@@ -166,8 +167,12 @@ Module Program
         End Using
     End Sub
 
+    ''' <summary>A new start, and a build started before the template is decoded.</summary>
     Private Sub LocalSitePhp()
+        Forms.html2apk.Close()
+        Forms.html2apk.Show()
         Dim main = Forms.html2apk
+        main.TextBox2.Text = "Php Site"
         main.TextBox1.Text = Directory.CreateDirectory(Path.Combine(work, "phpsite")).FullName
         File.WriteAllText(Path.Combine(main.TextBox1.Text, "index.php"), "<?php echo 1; ?>")
         main.RadioButton2.Checked = True
@@ -184,11 +189,16 @@ Module Program
         main.web.Checked = True
         Check(main.Label1.Text = "URL: " AndAlso Not main.TextBox1.ReadOnly AndAlso Not main.Button1.Enabled AndAlso Not main.RadioButton1.Enabled AndAlso main.GroupBox2.Visible, "the form is not in web mode")
         If secure Then main.https.Checked = True Else main.http.Checked = True
-        main.TextBox1.Text = "example.org/app"
-        Using apk = Build(If(secure, "https", "http"))
-            Dim page = Text(apk, "assets/index.html")
-            Check(page.Contains(If(secure, """https://example.org/app""", """http://example.org/app""")), "index.html sends elsewhere: " & page)
-        End Using
+        main.TextBox2.Text = If(secure, "Secure Site", "Web Site")
+        ' Each build follows an earlier one of this run that had another title.
+        For Each url In If(secure, {"example.org/app", "https://example.org/app"}, {"example.org/app"})
+            main.TextBox1.Text = url
+            Using apk = Build(If(secure, "https", "http"))
+                Check(Badging().Contains("application-label:'" & main.TextBox2.Text & "'"), "not labelled " & main.TextBox2.Text)
+                Dim page = Text(apk, "assets/index.html")
+                Check(page.Contains(If(secure, """https://example.org/app""", """http://example.org/app""")), "index.html sends elsewhere: " & page)
+            End Using
+        Next
         main.local.Checked = True
         Check(main.TextBox1.Text = "" AndAlso main.Button1.Enabled AndAlso Not main.GroupBox2.Visible, "Local Website did not bring the folder controls back")
     End Sub
