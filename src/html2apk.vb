@@ -8,7 +8,7 @@ Public Class html2apk
         File.Delete(IO.Path.Combine(IO.Path.GetTempPath, "apkd.cmd"))    'Delete File apkd.cmd from WIndows Temp
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub html2apk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Show()
         splashscreen1.Close()
         TextBox2.Focus()
@@ -217,7 +217,7 @@ Public Class html2apk
 
     Private Sub start_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles start.Tick
         convert.Show()
-        ' apktool writes apktool.yml last, so until it is there the decode started in Form1_Load
+        ' apktool writes apktool.yml last, so until it is there the decode started in html2apk_Load
         ' still reads data.apk and writes data/; start ticks again 100 ms later.
         If Not File.Exists(IO.Path.Combine(IO.Path.GetTempPath, "data/apktool.yml")) Then Return
         ' The manifest as decoded is kept, so that each build replaces YourAppName with its own
